@@ -1,0 +1,70 @@
+Module Module1
+
+    Dim url2 As String
+    Dim dateandurl As String
+    Dim day As DateTime = New DateTime()
+
+    Public Sub Web_loading(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' Uses the browser in the selected tab's first control; sender and e are not read.
+    ''' </summary>
+    Public Sub Web_navigated(ByVal sender As Object, ByVal e As WebBrowserNavigatedEventArgs)
+        CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).ScriptErrorsSuppressed = True
+        day = DateTime.Today
+
+        url2 = CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
+        ' Today has no time part, so a page gets one history entry per date.
+        dateandurl = day & ControlChars.Tab.ToString() & url2
+        If History.ListBox1.Items.Contains(dateandurl) Then
+
+        Else
+            History.ListBox1.Items.Add(dateandurl)
+            My.Settings.History.Add(dateandurl.ToString)
+            My.Settings.Save()
+        End If
+        ''''''''''''''''''''''Parent''''''''''''''''''''''''
+        If Parental_Control.chkActive.Checked Then
+            For Each whiteitem As String In Parental_Control.ListBox3.Items
+                ' Each matching item redirects and shows its own message; the loop does not stop
+                ' at the first match.
+                If url2.Contains(whiteitem) And Not whiteitem Is "" Then
+                    CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
+                    MsgBox("Website Blocked!" & vbCrLf & whiteitem.ToString, MsgBoxStyle.Exclamation, "Blocked Site")
+                End If
+            Next
+            For Each blackitem As String In Parental_Control.ListBox1.Items
+                ' String.Contains is case-sensitive, so list words must match the address's case.
+                If url2.Contains(blackitem) And Not blackitem Is "" Then
+                    CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
+                    MsgBox("Website Blocked!" & vbCrLf & "Reason: " & "word from blacklist = " & blackitem.ToString, MsgBoxStyle.Exclamation, "Blocked Site")
+                End If
+            Next
+
+        End If
+
+
+        ''''''''''''''''Zooming''''''''''''''''''''
+        If My.Settings.Zoom = 75 Then
+            ' Only these exact values check a menu item; no item is unchecked here.
+            Form1.ToolStripMenuItem7.Checked = True
+        ElseIf My.Settings.Zoom = 50 Then
+            Form1.ToolStripMenuItem8.Checked = True
+        ElseIf My.Settings.Zoom = 100 Then
+            Form1.ToolStripMenuItem6.Checked = True
+        ElseIf My.Settings.Zoom = 125 Then
+            Form1.ToolStripMenuItem5.Checked = True
+        ElseIf My.Settings.Zoom = 150 Then
+            Form1.ToolStripMenuItem4.Checked = True
+        ElseIf My.Settings.Zoom = 200 Then
+            Form1.ToolStripMenuItem3.Checked = True
+        ElseIf My.Settings.Zoom = 400 Then
+            Form1.ToolStripMenuItem2.Checked = True
+
+        End If
+
+    End Sub
+
+
+End Module
