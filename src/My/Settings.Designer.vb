@@ -39,6 +39,102 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />")> _
+        Public Property History() As Global.System.Collections.Specialized.StringCollection
+            Get
+                Return CType(Me("History"), Global.System.Collections.Specialized.StringCollection)
+            End Get
+            Set(ByVal value As Global.System.Collections.Specialized.StringCollection)
+                Me("History") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />")> _
+        Public Property BlockWebsites1() As Global.System.Collections.Specialized.StringCollection
+            Get
+                Return CType(Me("BlockWebsites1"), Global.System.Collections.Specialized.StringCollection)
+            End Get
+            Set(ByVal value As Global.System.Collections.Specialized.StringCollection)
+                Me("BlockWebsites1") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />")> _
+        Public Property BlockKeywords1() As Global.System.Collections.Specialized.StringCollection
+            Get
+                Return CType(Me("BlockKeywords1"), Global.System.Collections.Specialized.StringCollection)
+            End Get
+            Set(ByVal value As Global.System.Collections.Specialized.StringCollection)
+                Me("BlockKeywords1") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property HomePage() As String
+            Get
+                Return CType(Me("HomePage"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("HomePage") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Password() As String
+            Get
+                Return CType(Me("Password"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Password") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property BlockActive() As Boolean
+            Get
+                Return CType(Me("BlockActive"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("BlockActive") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property DeleteHisExit() As Boolean
+            Get
+                Return CType(Me("DeleteHisExit"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("DeleteHisExit") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")> _
+        Public Property Zoom() As Integer
+            Get
+                Return CType(Me("Zoom"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("Zoom") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
