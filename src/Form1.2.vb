@@ -54,9 +54,8 @@ Partial Public Class Form1
         If Set_HomePage.txtHomePage.Text.Length > 3 Then CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(Set_HomePage.txtHomePage.Text) Else CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(homepage)
 
 
-        ' TextBox.Text returns an empty string rather than Nothing, so this takes the text box
-        ' value even when it is empty. New tabs apply the length check again before using it.
-        If Not Set_HomePage.txtHomePage.Text Is Nothing Then
+        ' The Home button uses the saved home page under the same length check, else the default.
+        If Set_HomePage.txtHomePage.Text.Length > 3 Then
             homepage = Set_HomePage.txtHomePage.Text
         Else : homepage = "www.google.com"
         End If

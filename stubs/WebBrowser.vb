@@ -14,7 +14,7 @@ Public Class WebBrowser
     Public Property StatusText As String = ""
     Public Property ScriptErrorsSuppressed As Boolean
 
-    Private ReadOnly page As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .Dock = DockStyle.Fill}
+    Private WithEvents page As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .Dock = DockStyle.Fill}
     Private ReadOnly backList As New Stack(Of Uri)
     Private ReadOnly forwardList As New Stack(Of Uri)
 
@@ -118,14 +118,13 @@ Public Class WebBrowser
     End Sub
 
     ' Ctrl+F asks for a word and selects its first match in the page.
-    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-        If keyData <> (Keys.Control Or Keys.F) Then Return MyBase.ProcessCmdKey(msg, keyData)
+    Private Sub page_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles page.KeyDown
+        If e.KeyData <> (Keys.Control Or Keys.F) Then Return
         Dim word As String = InputBox("Find what:", "Find")
         Dim found As Integer = page.Text.IndexOf(word, StringComparison.OrdinalIgnoreCase)
         If word <> "" And found >= 0 Then page.Select(found, word.Length)
         page.Focus()
-        Return True
-    End Function
+    End Sub
 
     Public Sub ShowSaveAsDialog()
         Using dialog As New SaveFileDialog With {.Filter = "Web page (*.htm)|*.htm|All files (*.*)|*.*"}

@@ -1,3 +1,4 @@
+''' <summary>One test for each job in JOBS.md, through the program's own forms, menus and handlers.</summary>
 Public Class JobTests
     <Fact>
     Public Sub Start_OpensOneTabWithBrowserAndQuickLinks()
@@ -9,6 +10,224 @@ Public Class JobTests
                    Assert.Equal("http://www.google.com/", UI.Browser().Url.ToString())
                    Assert.Equal("net search", UI.Settings().Password)
                    Assert.Equal(100, UI.Settings().Zoom)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddressBar_EnterOpensAddressAndTimerShowsIt()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim first = UI.Page("First Page")
+                   UI.Navigate(first)
+                   Assert.Equal(first, UI.Browser().Url.AbsoluteUri)
+                   main.txtAddress.Text = "typing"
+                   UI.Pump()
+                   Assert.Equal(first, main.txtAddress.Text)
+                   Assert.Equal("First Page", main.TabControl1.SelectedTab.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BackAndForward_ButtonsAndMenuFollowTheLists()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim first = UI.Page("First"), second = UI.Page("Second")
+                   UI.Navigate(first)
+                   UI.Navigate(second)
+                   Assert.True(main.ToolStripButton1.Enabled)
+                   Assert.False(main.ForwardToolStripMenuItem.Enabled)
+                   main.ToolStripButton1.PerformClick()
+                   UI.Pump()
+                   Assert.Equal(first, UI.Browser().Url.AbsoluteUri)
+                   Assert.True(main.ToolStripButton2.Enabled)
+                   main.ForwardToolStripMenuItem.PerformClick()
+                   Assert.Equal(second, UI.Browser().Url.AbsoluteUri)
+                   main.BackToolStripMenuItem.PerformClick()
+                   main.ToolStripButton2.PerformClick()
+                   Assert.Equal(second, UI.Browser().Url.AbsoluteUri)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HomeStopRefresh_ToolbarAndMenu()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim page = UI.Page("Old")
+                   UI.Navigate(page)
+                   IO.File.WriteAllText(New Uri(page).LocalPath, "<title>New</title>")
+                   main.ToolStripButton9.PerformClick()
+                   Assert.Equal("New", UI.Browser().DocumentTitle)
+                   IO.File.WriteAllText(New Uri(page).LocalPath, "<title>Newer</title>")
+                   main.RefreshToolStripMenuItem.PerformClick()
+                   Assert.Equal("Newer", UI.Browser().DocumentTitle)
+                   main.StopToolStripMenuItem.PerformClick()
+                   main.ToolStripButton8.PerformClick()
+                   Assert.Equal("http://www.google.com/", UI.Browser().Url.ToString())
+                   main.HomePageToolStripMenuItem.PerformClick()
+                   Assert.Equal("http://www.wp.pl/", UI.Browser().Url.ToString())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SelectedWebsites_ChoosingOpensSiteAndResetsText()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   main.ToolStripComboBox1.SelectedItem = "Wikipedia"
+                   Assert.Equal("http://www.wikipedia.org/", UI.Browser().Url.ToString())
+                   Assert.Equal("Selected Websites", main.ToolStripComboBox1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuickLinks_EachPictureOpensItsSite()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim links As New Dictionary(Of PictureBox, String) From {
+                       {main.PictureBox1, "https://twitter.com/"}, {main.PictureBox2, "http://www.facebook.com/"},
+                       {main.PictureBox3, "http://www.youtube.com/"}, {main.PictureBox4, "http://uk.ask.com/"},
+                       {main.PictureBox5, "http://www.msn.com/"}, {main.PictureBox6, "http://uk.myspace.com/"},
+                       {main.PictureBox7, "http://www.google.com/"}, {main.PictureBox8, "http://www.ebay.co.uk/"},
+                       {main.PictureBox9, "http://www.bebo.com/"}, {main.PictureBox10, "http://www.yahoo.com/"},
+                       {main.PictureBox11, "http://www.wikipedia.org/"}, {main.PictureBox12, "http://www.bing.com/"},
+                       {main.PictureBox13, "http://www.amazon.com/"}}
+                   For Each link In links
+                       UI.Raise(link.Key, "OnClick", EventArgs.Empty)
+                       Assert.Equal(link.Value, UI.Browser().Url.ToString())
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuickSearch_ProviderFromScrollBarAndEscapedTerm()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   main.TextBox1.Text = "c# & vb"
+                   UI.Raise(main.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                   Assert.StartsWith("https://www.google.co.uk/search?q=c%23%20%26%20vb&ie=", UI.Browser().Url.AbsoluteUri)
+                   main.VScrollBar1.Value = 1
+                   UI.Raise(main.PictureBox15, "OnClick", EventArgs.Empty)
+                   Assert.StartsWith("http://uk.search.yahoo.com/search?p=c%23%20%26%20vb&ei=", UI.Browser().Url.AbsoluteUri)
+                   main.VScrollBar1.Value = 2
+                   UI.Raise(main.PictureBox15, "OnClick", EventArgs.Empty)
+                   Assert.StartsWith("http://www.bing.com/search?q=c%23%20%26%20vb&form=", UI.Browser().Url.AbsoluteUri)
+                   main.VScrollBar1.Value = 3
+                   UI.Raise(main.PictureBox15, "OnClick", EventArgs.Empty)
+                   Assert.StartsWith("http://uk.ask.com/web?q=c%23%20%26%20vb&search=", UI.Browser().Url.AbsoluteUri)
+                   main.VScrollBar1.Value = 4
+                   Assert.Equal(0, main.VScrollBar1.Value)
+                   Dim before = UI.Browser().Url
+                   main.TextBox1.Text = ""
+                   UI.Raise(main.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                   Assert.Same(before, UI.Browser().Url)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tabs_NewTabCaptionsAndTabMenu()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Assert.Equal(TabDrawMode.OwnerDrawFixed, main.TabControl1.DrawMode)
+                   main.ToolStripButton3.PerformClick()
+                   Assert.Equal(1, main.TabControl1.SelectedIndex)
+                   Dim page = UI.Page("A title that is longer than twenty characters")
+                   UI.Navigate(page)
+                   Assert.Equal("A title that is long", main.TabControl1.SelectedTab.Text)
+                   main.AddNewTabToolStripMenuItem1.PerformClick()
+                   main.AddNewTabToolStripMenuItem.PerformClick()
+                   Assert.Equal(4, main.TabControl1.TabCount)
+                   Assert.Equal(3, main.TabControl1.SelectedIndex)
+                   ' A right click on the second tab's header opens the menu for that tab.
+                   Dim header = main.TabControl1.GetTabRect(1)
+                   UI.Raise(main.TabControl1, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, header.X + 2, header.Y + 2, 0))
+                   Assert.True(main.ContextMenuStrip1.Visible)
+                   main.ContextMenuStrip1.Close()
+                   main.AddToFavoritesToolStripMenuItem.PerformClick()
+                   UI.WhenShown(Sub(f) UI.Press(f, "OK"))
+                   main.AddToFavoritesToolStripMenuItem.PerformClick()
+                   Assert.Equal(page, UI.Forms().Favorites.ListView1.Items.Cast(Of ListViewItem).Single().SubItems(1).Text)
+                   UI.WhenShown(Sub(f) UI.Press(f, "OK"))
+                   main.TabPropertiesToolStripMenuItem.PerformClick()
+                   Assert.Equal({"Favorites", "Properties"}, UI.Shown)
+                   IO.File.WriteAllText(New Uri(page).LocalPath, "<title>Refreshed</title>")
+                   main.RefreshTabToolStripMenuItem.PerformClick()
+                   Assert.Equal("Refreshed", CType(main.TabControl1.TabPages(1).Controls(0), Net_Search.WebBrowser).DocumentTitle)
+                   main.CloseTabToolStripMenuItem.PerformClick()
+                   Assert.Equal(3, main.TabControl1.TabCount)
+                   main.CloseOtherTabsToolStripMenuItem.PerformClick()
+                   Assert.Equal(1, main.TabControl1.TabCount)
+                   main.CloseTabToolStripMenuItem.PerformClick()
+                   Assert.Equal(1, main.TabControl1.TabCount)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewWindow_OpensSecondMainWindow()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   main.NewToolStripMenuItem.PerformClick()
+                   UI.Pump()
+                   Assert.Equal(2, Application.OpenForms.OfType(Of Form1).Count(Function(f) f.Visible))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenWebsite_DialogOpensTypedAddress()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim page = UI.Page("Opened")
+                   UI.WhenShown(Sub(f)
+                                    UI.Reply(f, page, "Navigate")
+                                    f.Close()
+                                End Sub)
+                   main.OpenWebsiteToolStripMenuItem.PerformClick()
+                   Assert.Equal(page, UI.Browser().Url.AbsoluteUri)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FileDialogs_ShowTheCurrentPage()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   UI.Navigate(UI.Page("Printed"))
+                   For Each item In {main.PrintPreviewToolStripMenuItem, main.PrintToolStripMenuItem, main.WebpageInfoToolStripMenuItem}
+                       UI.WhenShown(Sub(f) UI.Press(f, "OK"))
+                       item.PerformClick()
+                   Next
+                   Assert.Equal({"Print Preview", "Print", "Properties"}, UI.Shown)
+                   Dim target = IO.Path.GetTempFileName() & ".htm"
+                   UI.WhenShown(Sub(f)
+                                    UI.All(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = target
+                                    UI.Press(f, "Save")
+                                End Sub)
+                   main.SaveAsToolStripMenuItem.PerformClick()
+                   Assert.Equal(UI.Browser().DocumentText, IO.File.ReadAllText(target))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Edit_CommandsGoToThePage()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   UI.Navigate(UI.Page("Edit", "hello world"))
+                   Dim text = UI.All(UI.Browser()).OfType(Of TextBox).Single()
+                   main.SelectAllToolStripMenuItem.PerformClick()
+                   Assert.Equal(UI.Browser().DocumentText, text.SelectedText)
+                   main.CopyToolStripMenuItem.PerformClick()
+                   Assert.Equal(UI.Browser().DocumentText, Clipboard.GetText())
+                   main.CutToolStripMenuItem.PerformClick()
+                   main.PasteToolStripMenuItem.PerformClick()
+                   UI.WhenShown(Sub(f) UI.Reply(f, "WORLD", "OK"))
+                   main.FindTextToolStripMenuItem.PerformClick()
+                   UI.Pump(1000)
+                   Assert.Equal({"Find"}, UI.Shown)
+                   Assert.Equal("world", text.SelectedText)
+                   Dim source = ""
+                   UI.WhenShown(Sub(f)
+                                    source = UI.Forms().HTML_Source.txtSource.Text
+                                    f.Close()
+                                End Sub)
+                   main.PageSourceToolStripMenuItem.PerformClick()
+                   Assert.Equal(UI.Browser().DocumentText, source)
                End Sub)
     End Sub
 End Class

@@ -5,6 +5,8 @@
 Module UI
     Private ReadOnly answers As New Queue(Of Action(Of Form))
     Private ReadOnly answered As New HashSet(Of Form)
+    ''' <summary>The captions of the modal windows answered in this test, in order.</summary>
+    Friend ReadOnly Shown As New List(Of String)
 
     Function Forms() As Net_Search.My.MyProject.MyForms
         Return Net_Search.My.MyProject.Forms
@@ -14,14 +16,23 @@ Module UI
         Return Net_Search.My.MySettings.Default
     End Function
 
-    Sub Run(ByVal test As Action)
+    ''' <summary>
+    ''' Runs a test as a new start of the program: with fresh set, saved settings and favourites are
+    ''' cleared first; without it, the test starts from what the last one saved.
+    ''' </summary>
+    Sub Run(ByVal test As Action, Optional ByVal fresh As Boolean = True)
         Dim failure As Exception = Nothing
         Dim thread As New Threading.Thread(
             Sub()
                 Try
-                    Settings().Reset()
-                    If IO.Directory.Exists(Database()) Then IO.Directory.Delete(Database(), True)
+                    If fresh Then
+                        Settings().Reset()
+                        If IO.Directory.Exists(Database()) Then IO.Directory.Delete(Database(), True)
+                    Else
+                        Settings().Reload()
+                    End If
                     answers.Clear()
+                    Shown.Clear()
                     Dim timer As New Timer With {.Interval = 50, .Enabled = True}
                     AddHandler timer.Tick, AddressOf Answer
                     test()
@@ -34,8 +45,9 @@ Module UI
                 Next
             End Sub)
         thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
-        thread.Join()
+        If Not thread.Join(60000) Then Throw New TimeoutException("The test did not end; a window is left unanswered: " & String.Join(", ", Shown))
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -49,6 +61,19 @@ Module UI
     Function Browser() As Net_Search.WebBrowser
         Return CType(Forms().Form1.TabControl1.SelectedTab.Controls(0), Net_Search.WebBrowser)
     End Function
+
+    ''' <summary>Writes a page into a new temporary file and gives its address.</summary>
+    Function Page(ByVal title As String, Optional ByVal body As String = "") As String
+        Dim file As String = IO.Path.GetTempFileName() & ".html"
+        IO.File.WriteAllText(file, "<html><head><title>" & title & "</title></head><body>" & body & "</body></html>")
+        Return New Uri(file).AbsoluteUri
+    End Function
+
+    Sub Navigate(ByVal address As String)
+        Forms().Form1.txtAddress.Text = address
+        Raise(Forms().Form1.txtAddress, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Pump()
+    End Sub
 
     Function Database() As String
         Return IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Net Search", "database")
@@ -73,8 +98,10 @@ Module UI
         button.PerformClick()
     End Sub
 
-    Sub Type(ByVal form As Form, ByVal text As String)
+    ''' <summary>Types the text into the window's first text box and presses the button.</summary>
+    Sub Reply(ByVal form As Form, ByVal text As String, ByVal caption As String)
         All(form).OfType(Of TextBox).First().Text = text
+        Press(form, caption)
     End Sub
 
     Function All(ByVal parent As Control) As IEnumerable(Of Control)
@@ -91,6 +118,8 @@ Module UI
         Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible And f.Modal And Not answered.Contains(f))
         If top Is Nothing Or answers.Count = 0 Then Return
         answered.Add(top)
-        answers.Dequeue()(top)
+        Shown.Add(top.Text)
+        ' Run outside the timer's Tick, so that a window the answer opens can be answered too.
+        top.BeginInvoke(answers.Dequeue(), top)
     End Sub
 End Module
