@@ -11,7 +11,9 @@ Public Class Favorites
 
         ' The search also checks sub items and needs an exact, not prefix, match, so a URL equal
         ' to any title or saved URL counts as a duplicate.
-        Dim found As ListViewItem = ListView1.FindItemWithText(documentaddress1, True, 0, False)
+        Dim found As ListViewItem = Nothing
+        ' Mono's FindItemWithText throws on an empty list where .NET finds nothing.
+        If ListView1.Items.Count > 0 Then found = ListView1.FindItemWithText(documentaddress1, True, 0, False)
         If Not found Is Nothing Then
             MessageBox.Show("Website already saved in Favorites.", "Favorites", MessageBoxButtons.OK)
         Else

@@ -13,6 +13,17 @@ Partial Public Class Form1
         TabControl1.SelectedTab.Controls.Add(Web_Control)
         AddHandler Web_Control.Navigated, AddressOf Web_navigated
         AddHandler Web_Control.DocumentCompleted, AddressOf Web_loading
+        ' Saved history is listed before the first page opens, so that page is not recorded twice.
+        Try
+            Dim searchitem As String
+            ' If the setting has never been saved it is Nothing, For Each throws, and the history
+            ' list is left empty.
+            For Each searchitem In My.Settings.History
+                History.ListBox1.Items.Add(searchitem)
+
+            Next
+        Catch ex As Exception
+        End Try
         ' This navigates with whatever homepage holds before the saved setting is read. The
         ' navigation further down replaces it.
         CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(homepage)
@@ -28,16 +39,6 @@ Partial Public Class Form1
         ToolStripComboBox1.Items.Add("YouTube")
 
 
-        Try
-            Dim searchitem As String
-            ' If the setting has never been saved it is Nothing, For Each throws, and the history
-            ' list is left empty.
-            For Each searchitem In My.Settings.History
-                History.ListBox1.Items.Add(searchitem)
-
-            Next
-        Catch ex As Exception
-        End Try
         ' With owner drawing on, every tab header is painted by TabControl1_DrawItem; nothing
         ' draws the caption otherwise.
         TabControl1.DrawMode = TabDrawMode.OwnerDrawFixed

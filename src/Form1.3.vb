@@ -235,8 +235,9 @@ Partial Public Class Form1
         Dim title As String = DirectCast(TabControl1.TabPages(index).Controls(0), WebBrowser).DocumentTitle
         Dim Address As String = DirectCast(TabControl1.TabPages(index).Controls(0), WebBrowser).Url.ToString
         ' Duplicates are detected by address, not title, so two pages with the same title can both
-        ' be saved.
-        Dim listViewItem As ListViewItem = Favorites.ListView1.FindItemWithText(Address)
+        ' be saved. As in the Favorites dialog, the search takes in sub items and whole texts only.
+        Dim listViewItem As ListViewItem = Nothing
+        If Favorites.ListView1.Items.Count > 0 Then listViewItem = Favorites.ListView1.FindItemWithText(Address, True, 0, False)
         If Not listViewItem Is Nothing Then
             MessageBox.Show("Website already saved in Favorites.", "Favorites", MessageBoxButtons.OK)
         Else

@@ -56,8 +56,9 @@ Public Class WebBrowser
         Open(forwardList.Pop())
     End Sub
 
-    Public Overrides Sub Refresh()
-        MyBase.Refresh()
+    ' Shadows, not Overrides: Mono's Windows Forms calls Control.Refresh itself to repaint, and that
+    ' must not load the page again.
+    Public Shadows Sub Refresh()
         If Url IsNot Nothing Then Open(Url)
     End Sub
 

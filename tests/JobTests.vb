@@ -230,4 +230,235 @@ Public Class JobTests
                    Assert.Equal(UI.Browser().DocumentText, source)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub History_RecordsPagesAndDialogOpensAndDeletes()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim page = UI.Page("Visited")
+                   UI.Navigate(page)
+                   UI.Navigate(page)
+                   Dim entry As String = Today & vbTab & page
+                   Assert.Equal(1, UI.Forms().History.ListBox1.Items.Cast(Of String).Count(Function(i) i = entry))
+                   Assert.Contains(entry, UI.Settings().History.Cast(Of String))
+                   UI.Navigate(UI.Page("Other"))
+                   UI.WhenShown(Sub(f)
+                                    Dim list = UI.Forms().History.ListBox1
+                                    list.SelectedItem = entry
+                                    UI.Raise(list, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+                                    UI.Raise(list, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                                    f.Close()
+                                End Sub)
+                   main.HistoryToolStripMenuItem.PerformClick()
+                   Assert.Equal(page, UI.Browser().Url.AbsoluteUri)
+                   Assert.DoesNotContain(entry, UI.Settings().History.Cast(Of String))
+                   Assert.Equal(UI.Forms().History.ListBox1.Items.Cast(Of String), UI.Settings().History.Cast(Of String))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HistoryTools_DeleteNowAndDeleteOnExit()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   UI.WhenShown(Sub(f)
+                                    UI.Forms().HistoryTools.chkDeleteHistory.Checked = True
+                                    UI.Press(f, "Delete  Now")
+                                End Sub)
+                   main.HistoryToolStripMenuItem1.PerformClick()
+                   Assert.Empty(UI.Settings().History)
+                   Assert.Empty(UI.Forms().History.ListBox1.Items)
+                   Assert.True(UI.Settings().DeleteHisExit)
+                   UI.Navigate(UI.Page("Later"))
+                   Assert.NotEmpty(UI.Settings().History)
+                   main.Close()
+                   Assert.Empty(UI.Settings().History)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Favorites_AddRemoveOpenAndKeepAfterRestart()
+        Dim first = UI.Page("First"), second = UI.Page("Second")
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim favorites = UI.Forms().Favorites
+                   UI.Navigate(first)
+                   UI.WhenShown(Sub(f)
+                                    favorites.btnAddFavorites.PerformClick()
+                                    favorites.btnAddFavorites.PerformClick()
+                                    favorites.ListView1.Items(0).Selected = True
+                                    favorites.btnRemoveSelected.PerformClick()
+                                    favorites.btnAddFavorites.PerformClick()
+                                    f.Close()
+                                End Sub)
+                   UI.WhenShown(Sub(f) UI.Press(f, "OK"))
+                   main.AddThisWebpageToolStripMenuItem.PerformClick()
+                   Assert.Equal({"Favorites", "Favorites"}, UI.Shown)
+                   Assert.Equal(1, favorites.ListView1.Items.Count)
+                   UI.Navigate(second)
+                   UI.WhenShown(Sub(f)
+                                    favorites.btnAddFavorites.PerformClick()
+                                    favorites.ListView1.Items(0).Selected = True
+                                    UI.Raise(favorites.ListView1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+                                    favorites.ListView1.Items(0).Selected = False
+                                    favorites.ListView1.Items(1).Selected = True
+                                    favorites.NavigateSelectedToolStripMenuItem.PerformClick()
+                                    favorites.ListView1.Items(1).Selected = False
+                                    favorites.ListView1.Items(0).Selected = True
+                                    UI.Raise(favorites.ListView1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                                    favorites.ListView1.Items(0).Selected = True
+                                    favorites.DeleteToolStripMenuItem.PerformClick()
+                                    favorites.btnAddFavorites.PerformClick()
+                                    f.Close()
+                                End Sub)
+                   main.AddThisWebpageToolStripMenuItem.PerformClick()
+                   Assert.Equal(second, UI.Browser().Url.AbsoluteUri)
+                   Assert.Equal("Second", favorites.ListView1.Items.Cast(Of ListViewItem).Single().Text)
+                   main.Close()
+               End Sub)
+        UI.Run(Sub()
+                   UI.Start()
+                   Dim saved = UI.Forms().Favorites.ListView1.Items.Cast(Of ListViewItem).Single()
+                   Assert.Equal({"Second", second}, saved.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(i) i.Text))
+               End Sub, fresh:=False)
+    End Sub
+
+    <Fact>
+    Public Sub ParentalControl_PasswordListsAndBlocking()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim control = UI.Forms().Parental_Control
+                   UI.WhenShown(Sub(f) UI.Reply(f, "wrong", "OK"))
+                   main.ParentalControlToolStripMenuItem.PerformClick()
+                   UI.WhenShown(Sub(f) UI.Reply(f, "net search", "OK"))
+                   UI.WhenShown(Sub(f)
+                                    control.txtWebsiteToBlock.Text = "blocked.example"
+                                    control.BtnAddSite.PerformClick()
+                                    control.BtnAddKeyword.PerformClick()
+                                    control.txtBlockKeywords.Text = "games"
+                                    control.BtnAddKeyword.PerformClick()
+                                    f.Close()
+                                End Sub)
+                   UI.WhenShown(Sub(f) UI.Press(f, "Yes"))
+                   main.ParentalControlToolStripMenuItem.PerformClick()
+                   Assert.Equal({"Authorisation", "Authorisation", "Parental_Control", "Parental Control Status"}, UI.Shown)
+                   Assert.True(UI.Settings().BlockActive)
+                   Assert.True(main.ParentalControlToolStripMenuItem.Checked)
+                   Assert.Equal({"blocked.example"}, UI.Settings().BlockWebsites1.Cast(Of String))
+                   Assert.Equal({"games"}, UI.Settings().BlockKeywords1.Cast(Of String))
+                   UI.WhenShown(Sub(f) UI.Press(f, "OK"))
+                   UI.Navigate("http://example.com/games")
+                   Assert.Equal("http://www.microsoft.com/en-us/default.aspx", UI.Browser().Url.ToString())
+                   Assert.Equal("Blocked Site", UI.Shown.Last())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeHomePage_ApplySavesAndNextStartOpensIt()
+        Dim home = UI.Page("Home")
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   UI.WhenShown(Sub(f) UI.Reply(f, home, "Apply"))
+                   UI.WhenShown(Sub(f) UI.Press(f, "No"))
+                   UI.WhenShown(Sub(f) UI.Press(f, "OK"))
+                   main.ChangeHomePageToolStripMenuItem.PerformClick()
+                   Assert.Equal(home, UI.Settings().HomePage)
+                   ' The program saves its settings as it exits (SaveMySettingsOnExit).
+                   UI.Settings().Save()
+               End Sub)
+        UI.Run(Sub()
+                   UI.Start()
+                   Assert.Equal(home, UI.Browser().Url.AbsoluteUri)
+                   UI.Forms().Form1.ToolStripButton3.PerformClick()
+                   Assert.Equal(home, UI.Browser().Url.AbsoluteUri)
+               End Sub, fresh:=False)
+    End Sub
+
+    <Fact>
+    Public Sub Zoom_ItemCheckedPageZoomedAndLevelSaved()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim text = UI.All(UI.Browser()).OfType(Of TextBox).Single()
+                   main.ToolStripMenuItem2.PerformClick()
+                   Assert.Equal("Zoom (400%)", main.ZoomToolStripMenuItem.Text)
+                   Assert.Equal(400, UI.Settings().Zoom)
+                   Assert.Equal(UI.Browser().Font.Size * 4, text.Font.Size, 1)
+                   main.ToolStripMenuItem7.PerformClick()
+                   Assert.Equal({main.ToolStripMenuItem7}, main.ZoomToolStripMenuItem.DropDownItems.OfType(Of ToolStripMenuItem).Where(Function(i) i.Checked))
+                   main.ToolStripMenuItem7.Checked = False
+                   UI.Navigate(UI.Page("Zoomed"))
+                   Assert.True(main.ToolStripMenuItem7.Checked)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FullScreen_HidesBarsTopEdgeShowsThemUncheckRestores()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   main.FullToolStripMenuItem.PerformClick()
+                   Cursor.Position = New Drawing.Point(600, 600)
+                   UI.Pump()
+                   Assert.False(main.MenuStrip1.Visible Or main.ToolStrip1.Visible Or main.PictureBox1.Visible Or main.TextBox1.Visible Or main.StatusStrip1.Visible)
+                   Cursor.Position = New Drawing.Point(600, 0)
+                   UI.Pump()
+                   Assert.True(main.MenuStrip1.Visible And main.ToolStrip2.Visible)
+                   main.FullToolStripMenuItem.PerformClick()
+                   Cursor.Position = New Drawing.Point(600, 600)
+                   UI.Pump()
+                   Assert.True(main.MenuStrip1.Visible And main.PictureBox15.Visible And main.StatusStrip1.Visible)
+                   Assert.Equal(New Drawing.Point(0, 93), main.TabControl1.Location)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub About_ShowsHelpTexts()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim texts As String() = Nothing
+                   UI.WhenShown(Sub(f)
+                                    texts = {UI.Forms().Help.txtAbout.Text, UI.Forms().Help.txtOptions.Text}
+                                    f.Close()
+                                End Sub)
+                   main.AboutToolStripMenuItem.PerformClick()
+                   Assert.StartsWith("Browser:  Net Search.exe", texts(0))
+                   Assert.StartsWith("Multi Search:", texts(1))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InternetProperties_RunsTheControlPanel()
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.GetTempFileName() & ".d").FullName
+        Dim record = IO.Path.Combine(folder, "args")
+        IO.File.WriteAllText(IO.Path.Combine(folder, "rundll32.exe"), "#!/bin/sh" & vbLf & "echo ""$*"" > '" & record & "'" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(folder, "rundll32.exe")).WaitForExit()
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & path)
+        Try
+            UI.Run(Sub()
+                       UI.Start().InternetPropertiesToolStripMenuItem.PerformClick()
+                       For i = 1 To 50
+                           If IO.File.Exists(record) Then Exit For
+                           UI.Pump(100)
+                       Next
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+        Assert.Equal("shell32.dll,Control_RunDLL inetcpl.cpl,,0", IO.File.ReadAllText(record).Trim())
+    End Sub
+
+    <Fact>
+    Public Sub Exit_AsksWithSeveralTabsAndWritesFavorites()
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   main.ToolStripButton3.PerformClick()
+                   UI.WhenShown(Sub(f) UI.Press(f, "No"))
+                   main.ExitToolStripMenuItem.PerformClick()
+                   Assert.True(main.Visible)
+                   UI.WhenShown(Sub(f) UI.Press(f, "Yes"))
+                   main.ExitToolStripMenuItem.PerformClick()
+                   Assert.Equal({"Exit", "Exit"}, UI.Shown)
+                   Assert.True(main.IsDisposed)
+                   Assert.True(IO.File.Exists(IO.Path.Combine(UI.Database(), "site.txt")))
+               End Sub)
+    End Sub
 End Class

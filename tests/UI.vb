@@ -7,6 +7,7 @@ Module UI
     Private ReadOnly answered As New HashSet(Of Form)
     ''' <summary>The captions of the modal windows answered in this test, in order.</summary>
     Friend ReadOnly Shown As New List(Of String)
+    Private failure As Exception
 
     Function Forms() As Net_Search.My.MyProject.MyForms
         Return Net_Search.My.MyProject.Forms
@@ -21,9 +22,10 @@ Module UI
     ''' cleared first; without it, the test starts from what the last one saved.
     ''' </summary>
     Sub Run(ByVal test As Action, Optional ByVal fresh As Boolean = True)
-        Dim failure As Exception = Nothing
+        failure = Nothing
         Dim thread As New Threading.Thread(
             Sub()
+                Dim timer As New Timer With {.Interval = 50}
                 Try
                     If fresh Then
                         Settings().Reset()
@@ -33,13 +35,13 @@ Module UI
                     End If
                     answers.Clear()
                     Shown.Clear()
-                    Dim timer As New Timer With {.Interval = 50, .Enabled = True}
                     AddHandler timer.Tick, AddressOf Answer
+                    timer.Start()
                     test()
-                    timer.Dispose()
                 Catch ex As Exception
-                    failure = ex
+                    failure = If(failure, ex)
                 End Try
+                timer.Dispose()
                 For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
                     open.Dispose()
                 Next
@@ -47,7 +49,14 @@ Module UI
         thread.SetApartmentState(Threading.ApartmentState.STA)
         thread.IsBackground = True
         thread.Start()
-        If Not thread.Join(60000) Then Throw New TimeoutException("The test did not end; a window is left unanswered: " & String.Join(", ", Shown))
+        If Not thread.Join(60000) Then
+            ' Close what is left open, so that the tests after this one can run.
+            For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                open.BeginInvoke(New Action(AddressOf open.Dispose))
+            Next
+            thread.Join(10000)
+            failure = New TimeoutException("A window was left unanswered after: " & String.Join(", ", Shown), failure)
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -120,6 +129,13 @@ Module UI
         answered.Add(top)
         Shown.Add(top.Text)
         ' Run outside the timer's Tick, so that a window the answer opens can be answered too.
-        top.BeginInvoke(answers.Dequeue(), top)
+        Dim act = answers.Dequeue()
+        top.BeginInvoke(New Action(Sub()
+                                       Try
+                                           act(top)
+                                       Catch ex As Exception
+                                           failure = If(failure, ex)
+                                       End Try
+                                   End Sub))
     End Sub
 End Module

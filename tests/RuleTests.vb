@@ -1,0 +1,13 @@
+''' <summary>The rules, branches and error paths that the jobs rest on.</summary>
+Public Class RuleTests
+    <Fact>
+    Public Sub History_OnePageOncePerDateAcrossRestarts()
+        UI.Run(Sub() UI.Start())
+        UI.Run(Sub()
+                   UI.Start()
+                   Dim entry As String = Today & vbTab & "http://www.google.com/"
+                   Assert.Equal({entry}, UI.Settings().History.Cast(Of String))
+                   Assert.Equal({entry}, UI.Forms().History.ListBox1.Items.Cast(Of String))
+               End Sub, fresh:=False)
+    End Sub
+End Class
