@@ -110,6 +110,7 @@ Partial Public Class Form1
         End If
 
         Parental_Control.chkActive.Checked = My.Settings.BlockActive
+        HistoryTools.chkDeleteHistory.Checked = My.Settings.DeleteHisExit
 
 
         Try

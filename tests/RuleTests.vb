@@ -1,6 +1,22 @@
 ''' <summary>The rules, branches and error paths that the jobs rest on.</summary>
 Public Class RuleTests
     <Fact>
+    Public Sub DeleteHistoryOnExit_SavedChoiceHoldsAfterRestart()
+        UI.Run(Sub()
+                   UI.Start()
+                   UI.Settings().DeleteHisExit = True
+                   UI.Settings().Save()
+               End Sub)
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Assert.NotEmpty(UI.Settings().History)
+                   main.Close()
+                   Assert.Empty(UI.Settings().History)
+                   Assert.Empty(UI.Forms().History.ListBox1.Items)
+               End Sub, fresh:=False)
+    End Sub
+
+    <Fact>
     Public Sub History_OnePageOncePerDateAcrossRestarts()
         UI.Run(Sub() UI.Start())
         UI.Run(Sub()
