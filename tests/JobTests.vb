@@ -301,10 +301,12 @@ Public Class JobTests
                    Assert.Equal({"Favorites", "Favorites"}, UI.Shown)
                    Assert.Equal(1, favorites.ListView1.Items.Count)
                    UI.Navigate(second)
+                   Dim opened = ""
                    UI.WhenShown(Sub(f)
                                     favorites.btnAddFavorites.PerformClick()
                                     favorites.ListView1.Items(0).Selected = True
                                     UI.Raise(favorites.ListView1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+                                    opened = UI.Browser().Url.AbsoluteUri
                                     favorites.ListView1.Items(0).Selected = False
                                     favorites.ListView1.Items(1).Selected = True
                                     favorites.NavigateSelectedToolStripMenuItem.PerformClick()
@@ -317,6 +319,7 @@ Public Class JobTests
                                     f.Close()
                                 End Sub)
                    main.AddThisWebpageToolStripMenuItem.PerformClick()
+                   Assert.Equal(first, opened)
                    Assert.Equal(second, UI.Browser().Url.AbsoluteUri)
                    Assert.Equal("Second", favorites.ListView1.Items.Cast(Of ListViewItem).Single().Text)
                    main.Close()

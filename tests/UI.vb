@@ -8,6 +8,7 @@ Module UI
     ''' <summary>The captions of the modal windows answered in this test, in order.</summary>
     Friend ReadOnly Shown As New List(Of String)
     Private failure As Exception
+    Private waiting As Date
 
     Function Forms() As Net_Search.My.MyProject.MyForms
         Return Net_Search.My.MyProject.Forms
@@ -50,12 +51,9 @@ Module UI
         thread.IsBackground = True
         thread.Start()
         If Not thread.Join(60000) Then
-            ' Close what is left open, so that the tests after this one can run.
-            For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                open.BeginInvoke(New Action(AddressOf open.Dispose))
-            Next
-            thread.Join(10000)
-            failure = New TimeoutException("A window was left unanswered after: " & String.Join(", ", Shown), failure)
+            ' A test stuck in Windows Forms leaves the others nothing to run on: stop the run.
+            Console.Error.WriteLine("A test did not end; windows answered: " & String.Join(", ", Shown))
+            Environment.Exit(1)
         End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
@@ -125,7 +123,16 @@ Module UI
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         answered.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible And f.Modal And Not answered.Contains(f))
-        If top Is Nothing Or answers.Count = 0 Then Return
+        If top Is Nothing Then Return
+        If answers.Count = 0 Then
+            ' A window that the test did not expect fails it, and is closed so that the test ends.
+            If waiting = Nothing Then waiting = Now
+            If Now < waiting.AddSeconds(5) Then Return
+            failure = If(failure, New Exception("Unexpected window: " & top.Text))
+            top.Close()
+        End If
+        waiting = Nothing
+        If answers.Count = 0 Then Return
         answered.Add(top)
         Shown.Add(top.Text)
         ' Run outside the timer's Tick, so that a window the answer opens can be answered too.
