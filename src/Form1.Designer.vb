@@ -474,6 +474,8 @@ Partial Class Form1
         '
         Me.txtAddress.Name = "txtAddress"
         Me.txtAddress.Size = New System.Drawing.Size(400, 25)
+        ' Mono sizes a ToolStripTextBox to its text box's preferred width, which is 0 when empty.
+        Me.txtAddress.TextBox.MinimumSize = New System.Drawing.Size(400, 0)
         '
         'ToolStripSeparator14
         '

@@ -6,6 +6,7 @@ Public Class Set_HomePage
         ' open.
         If txtHomePage.Text.Length > 3 Then
             My.Settings.HomePage = txtHomePage.Text
+            My.Settings.Save()
 
             Dim result As DialogResult = Nothing
             result = MsgBox("In order to save the new home page the browser needs to be restarted." + vbNewLine + _

@@ -371,8 +371,6 @@ Public Class JobTests
                    UI.WhenShown(Sub(f) UI.Press(f, "OK"))
                    main.ChangeHomePageToolStripMenuItem.PerformClick()
                    Assert.Equal(home, UI.Settings().HomePage)
-                   ' The program saves its settings as it exits (SaveMySettingsOnExit).
-                   UI.Settings().Save()
                End Sub)
         UI.Run(Sub()
                    UI.Start()
