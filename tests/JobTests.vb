@@ -128,7 +128,10 @@ Public Class JobTests
     Public Sub Tabs_NewTabCaptionsAndTabMenu()
         UI.Run(Sub()
                    Dim main = UI.Start()
-                   Assert.Equal(TabDrawMode.OwnerDrawFixed, main.TabControl1.DrawMode)
+                   Dim header = main.TabControl1.GetTabRect(0)
+                   Dim shot As New Drawing.Bitmap(main.TabControl1.Width, main.TabControl1.Height)
+                   main.TabControl1.DrawToBitmap(shot, New Drawing.Rectangle(Drawing.Point.Empty, shot.Size))
+                   Assert.Equal(Drawing.Color.YellowGreen.ToArgb(), shot.GetPixel(header.X + 3, header.Bottom - 3).ToArgb())
                    main.ToolStripButton3.PerformClick()
                    Assert.Equal(1, main.TabControl1.SelectedIndex)
                    Dim page = UI.Page("A title that is longer than twenty characters")
@@ -139,7 +142,7 @@ Public Class JobTests
                    Assert.Equal(4, main.TabControl1.TabCount)
                    Assert.Equal(3, main.TabControl1.SelectedIndex)
                    ' A right click on the second tab's header opens the menu for that tab.
-                   Dim header = main.TabControl1.GetTabRect(1)
+                   header = main.TabControl1.GetTabRect(1)
                    UI.Raise(main.TabControl1, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, header.X + 2, header.Y + 2, 0))
                    Assert.True(main.ContextMenuStrip1.Visible)
                    main.ContextMenuStrip1.Close()
@@ -359,6 +362,13 @@ Public Class JobTests
                    Assert.Equal("http://www.microsoft.com/en-us/default.aspx", UI.Browser().Url.ToString())
                    Assert.Equal("Blocked Site", UI.Shown.Last())
                End Sub)
+        UI.Run(Sub()
+                   Dim main = UI.Start()
+                   Dim control = UI.Forms().Parental_Control
+                   Assert.Equal({"blocked.example"}, control.ListBox3.Items.Cast(Of String))
+                   Assert.Equal({"games"}, control.ListBox1.Items.Cast(Of String))
+                   Assert.True(control.chkActive.Checked And main.ParentalControlToolStripMenuItem.Checked)
+               End Sub, fresh:=False)
     End Sub
 
     <Fact>

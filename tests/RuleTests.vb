@@ -17,13 +17,17 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub History_OnePageOncePerDateAcrossRestarts()
-        UI.Run(Sub() UI.Start())
+    Public Sub History_KeptAndOnePageOncePerDateAcrossRestarts()
+        Dim page = UI.Page("Kept")
         UI.Run(Sub()
                    UI.Start()
-                   Dim entry As String = Today & vbTab & "http://www.google.com/"
-                   Assert.Equal({entry}, UI.Settings().History.Cast(Of String))
-                   Assert.Equal({entry}, UI.Forms().History.ListBox1.Items.Cast(Of String))
+                   UI.Navigate(page)
+               End Sub)
+        UI.Run(Sub()
+                   UI.Start()
+                   Dim entries = {Today & vbTab & "http://www.google.com/", Today & vbTab & page}
+                   Assert.Equal(entries, UI.Settings().History.Cast(Of String))
+                   Assert.Equal(entries, UI.Forms().History.ListBox1.Items.Cast(Of String))
                End Sub, fresh:=False)
     End Sub
 

@@ -43,7 +43,7 @@ Module UI
                     failure = If(failure, ex)
                 End Try
                 timer.Dispose()
-                For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                For Each open As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).ToList()
                     open.Dispose()
                 Next
             End Sub)
