@@ -327,8 +327,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub HomePageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomePageToolStripMenuItem.Click
-        ' This goes to a fixed address, not the configured homepage.
-        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate("www.wp.pl")
+        ' Goes to the same home page as the Home button.
+        CType(TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Navigate(homepage)
 
     End Sub
 
@@ -366,16 +366,21 @@ Partial Public Class Form1
         If TabControl1.SelectedIndex = e.Index Then
             drawBrush = New SolidBrush(Color.YellowGreen)
             g.FillRectangle(drawBrush, e.Bounds)
+            drawBrush.Dispose()
             Dim pen As New System.Drawing.Pen(Color.Blue, 1)
             g.DrawRectangle(pen, e.Bounds.Location.X, e.Bounds.Location.Y, Me.Width, 24)
+            pen.Dispose()
             drawBrush = New SolidBrush(t.ForeColor)
             g.DrawString(strTitle, TabControl1.Font, drawBrush, r, sf)
         Else
             drawBrush = New SolidBrush(Color.WhiteSmoke)
             g.FillRectangle(drawBrush, e.Bounds)
+            drawBrush.Dispose()
             drawBrush = New SolidBrush(Color.Black)
             g.DrawString(strTitle, Me.TabControl1.Font, drawBrush, r, sf)
         End If
+        drawBrush.Dispose()
+        sf.Dispose()
     End Sub
 
 

@@ -95,15 +95,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        'When delete history is checked it deletes the values from history setting in My.Settings and its corresponding listbox in the History form.
-        If HistoryTools.chkDeleteHistory.Checked = True Then
-            ' This runs before the confirmation below, so history is cleared even if the user then
-            ' chooses No and the form stays open.
-            My.Settings.History.Clear()
-            My.Settings.Save()
-            History.ListBox1.Items.Clear()
-        End If
-
         ' With a single tab there is no prompt, and closing goes ahead.
         If TabControl1.TabPages.Count > 1 Then
             'Promts you to confirm the exit of the program if you have more than one tab open.
@@ -112,6 +103,14 @@ Partial Public Class Form1
             Else
                 e.Cancel = True
             End If
+        End If
+
+        'When delete history is checked it deletes the values from history setting in My.Settings and its corresponding listbox in the History form.
+        ' This runs after the confirmation above, so history stays when the user chooses No.
+        If HistoryTools.chkDeleteHistory.Checked = True And e.Cancel = False Then
+            My.Settings.History.Clear()
+            My.Settings.Save()
+            History.ListBox1.Items.Clear()
         End If
     End Sub
 
@@ -179,6 +178,9 @@ Partial Public Class Form1
                 Exit For
             End If
         Next
+        ' A click beside the tab headers leaves index past the last tab: the menu then acts on the
+        ' selected tab.
+        If index = TabControl1.TabCount Then index = TabControl1.SelectedIndex
 
     End Sub
 

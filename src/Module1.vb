@@ -8,13 +8,13 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' Uses the browser in the selected tab's first control; sender and e are not read.
+    ''' Works on the browser that navigated (sender), whichever tab holds it; e is not read.
     ''' </summary>
     Public Sub Web_navigated(ByVal sender As Object, ByVal e As WebBrowserNavigatedEventArgs)
-        CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).ScriptErrorsSuppressed = True
+        CType(sender, WebBrowser).ScriptErrorsSuppressed = True
         day = DateTime.Today
 
-        url2 = CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
+        url2 = CType(sender, WebBrowser).Url.ToString
         ' Today has no time part, so a page gets one history entry per date.
         dateandurl = day & ControlChars.Tab.ToString() & url2
         If History.ListBox1.Items.Contains(dateandurl) Then
@@ -30,14 +30,14 @@ Module Module1
                 ' Each matching item redirects and shows its own message; the loop does not stop
                 ' at the first match.
                 If url2.Contains(whiteitem) And Not whiteitem Is "" Then
-                    CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
+                    CType(sender, WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
                     MsgBox("Website Blocked!" & vbCrLf & whiteitem.ToString, MsgBoxStyle.Exclamation, "Blocked Site")
                 End If
             Next
             For Each blackitem As String In Parental_Control.ListBox1.Items
                 ' String.Contains is case-sensitive, so list words must match the address's case.
                 If url2.Contains(blackitem) And Not blackitem Is "" Then
-                    CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
+                    CType(sender, WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
                     MsgBox("Website Blocked!" & vbCrLf & "Reason: " & "word from blacklist = " & blackitem.ToString, MsgBoxStyle.Exclamation, "Blocked Site")
                 End If
             Next

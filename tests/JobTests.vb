@@ -66,7 +66,7 @@ Public Class JobTests
                    main.ToolStripButton8.PerformClick()
                    Assert.Equal("http://www.google.com/", UI.Browser().Url.ToString())
                    main.HomePageToolStripMenuItem.PerformClick()
-                   Assert.Equal("http://www.wp.pl/", UI.Browser().Url.ToString())
+                   Assert.Equal("http://www.google.com/", UI.Browser().Url.ToString())
                End Sub)
     End Sub
 
@@ -158,6 +158,13 @@ Public Class JobTests
                    Assert.Equal("Refreshed", CType(main.TabControl1.TabPages(1).Controls(0), Net_Search.WebBrowser).DocumentTitle)
                    main.CloseTabToolStripMenuItem.PerformClick()
                    Assert.Equal(3, main.TabControl1.TabCount)
+                   ' A right click beside the headers opens the menu for the selected tab.
+                   UI.Raise(main.TabControl1, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, main.TabControl1.Width - 5, header.Y + 2, 0))
+                   main.ContextMenuStrip1.Close()
+                   main.CloseTabToolStripMenuItem.PerformClick()
+                   Assert.Equal(2, main.TabControl1.TabCount)
+                   UI.Raise(main.TabControl1, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, main.TabControl1.Width - 5, header.Y + 2, 0))
+                   main.ContextMenuStrip1.Close()
                    main.CloseOtherTabsToolStripMenuItem.PerformClick()
                    Assert.Equal(1, main.TabControl1.TabCount)
                    main.CloseTabToolStripMenuItem.PerformClick()

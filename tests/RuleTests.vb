@@ -50,7 +50,7 @@ Public Class RuleTests
     <Fact>
     Public Sub ParentalBlock_MatchesSitesAndKeywordsAsWrittenWhileActive()
         UI.Run(Sub()
-                   UI.Start()
+                   Dim main = UI.Start()
                    Dim control = UI.Forms().Parental_Control
                    control.ListBox3.Items.Add("blocked.example")
                    control.ListBox1.Items.Add("games")
@@ -63,6 +63,14 @@ Public Class RuleTests
                    UI.Navigate("http://blocked.example/")
                    Assert.Equal("http://www.microsoft.com/en-us/default.aspx", UI.Browser().Url.ToString())
                    Assert.Equal({"Blocked Site"}, UI.Shown)
+                   ' A page opened in a tab that is not selected is recorded and blocked in that tab.
+                   Dim first = UI.Browser()
+                   main.ToolStripButton3.PerformClick()
+                   UI.WhenShown(Sub(f) UI.Press(f, "OK"))
+                   first.Navigate("http://blocked.example/other")
+                   Assert.Equal("http://www.microsoft.com/en-us/default.aspx", first.Url.ToString())
+                   Assert.Equal("http://www.google.com/", UI.Browser().Url.ToString())
+                   Assert.Contains(Today & vbTab & "http://blocked.example/other", UI.Settings().History.Cast(Of String))
                End Sub)
     End Sub
 
