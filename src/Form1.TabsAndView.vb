@@ -203,27 +203,22 @@ Partial Public Class Form1
 
     Private Sub CloseOtherTabsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseOtherTabsToolStripMenuItem.Click
         'Close all other tabs except the current website.
-        Dim counter As Integer = 0
         ' The clicked tab's address is read first because every tab except the last is removed
         ' below. The last tab then shows that page.
-        Dim Web As String = DirectCast(TabControl1.TabPages(index).Controls(0), WebBrowser).Url.ToString
-        Dim num As Integer = TabControl1.TabPages.Count - 1
+        Dim address As String = DirectCast(TabControl1.TabPages(index).Controls(0), WebBrowser).Url.ToString
+        Dim lastIndex As Integer = TabControl1.TabPages.Count - 1
 
-        TabControl1.SelectTab(num)
-        DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(Web)
+        TabControl1.SelectTab(lastIndex)
+        DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).Navigate(address)
 
-        ' With 4 tabs num is 3: the last tab navigates to the saved address, and three removals at
-        ' position 0 leave only that tab. counter is reset to 0 on every pass, so the first tab is
-        ' always the one removed.
-        For i As Integer = 0 To num - 1
+        ' With 4 tabs lastIndex is 3: the last tab navigates to the saved address, and three
+        ' removals at position 0 leave only that tab.
+        For i As Integer = 0 To lastIndex - 1
 
-            counter = 0
             'Removes the first tab from the tabcontrol.
-            If counter = 0 Then
-                TabControl1.TabPages.RemoveAt(counter)
-                ' tabCount is kept in step with each removed page.
-                tabCount = tabCount - 1
-            End If
+            TabControl1.TabPages.RemoveAt(0)
+            ' tabCount is kept in step with each removed page.
+            tabCount = tabCount - 1
         Next
     End Sub
 
@@ -286,9 +281,8 @@ Partial Public Class Form1
             ToolStripMenuItem2.Checked = False
             ToolStripMenuItem8.Checked = False
 
-            Dim browser, browserInstance As Object
+            Dim browserInstance As Object
             Try
-                browser = Nothing
                 ' ExecWB is late bound on the ActiveX object, so the file needs Option Strict Off.
                 ' Only the selected tab is zoomed.
                 browserInstance = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).ActiveXInstance
@@ -318,9 +312,8 @@ Partial Public Class Form1
             ToolStripMenuItem7.Checked = False
             ToolStripMenuItem2.Checked = False
 
-            Dim browser, browserInstance As Object
+            Dim browserInstance As Object
             Try
-                browser = Nothing
                 browserInstance = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).ActiveXInstance
                 'Changes the zoom of the page into 50%.
                 browserInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_DONTPROMPTUSER, 50, System.IntPtr.Zero)
@@ -349,9 +342,8 @@ Partial Public Class Form1
             ToolStripMenuItem7.Checked = False
             ToolStripMenuItem8.Checked = False
 
-            Dim browser, browserInstance As Object
+            Dim browserInstance As Object
             Try
-                browser = Nothing
                 browserInstance = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).ActiveXInstance
                 'Changes the zoom of the page into 100%.
                 browserInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_DONTPROMPTUSER, 100, System.IntPtr.Zero)
@@ -380,9 +372,8 @@ Partial Public Class Form1
             ToolStripMenuItem7.Checked = False
             ToolStripMenuItem8.Checked = False
 
-            Dim browser, browserInstance As Object
+            Dim browserInstance As Object
             Try
-                browser = Nothing
                 browserInstance = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).ActiveXInstance
                 'Changes the zoom of the page into 125%.
                 browserInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_DONTPROMPTUSER, 125, System.IntPtr.Zero)
@@ -411,9 +402,8 @@ Partial Public Class Form1
             ToolStripMenuItem7.Checked = False
             ToolStripMenuItem8.Checked = False
 
-            Dim browser, browserInstance As Object
+            Dim browserInstance As Object
             Try
-                browser = Nothing
                 browserInstance = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).ActiveXInstance
                 'Changes the zoom of the page into 150%.
                 browserInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_DONTPROMPTUSER, 150, System.IntPtr.Zero)
@@ -442,9 +432,8 @@ Partial Public Class Form1
             ToolStripMenuItem7.Checked = False
             ToolStripMenuItem8.Checked = False
 
-            Dim browser, browserInstance As Object
+            Dim browserInstance As Object
             Try
-                browser = Nothing
                 browserInstance = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).ActiveXInstance
                 'Changes the zoom of the page into 200%.
                 browserInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_DONTPROMPTUSER, 200, System.IntPtr.Zero)
@@ -473,9 +462,8 @@ Partial Public Class Form1
             ToolStripMenuItem7.Checked = False
             ToolStripMenuItem8.Checked = False
 
-            Dim browser, browserInstance As Object
+            Dim browserInstance As Object
             Try
-                browser = Nothing
                 browserInstance = DirectCast(TabControl1.SelectedTab.Controls(0), WebBrowser).ActiveXInstance
                 'Changes the zoom of the page into 400%.
                 browserInstance.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_DONTPROMPTUSER, 400, System.IntPtr.Zero)
