@@ -291,15 +291,15 @@ Partial Public Class Form1
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         ' Document is Nothing before any page has loaded, so these edit commands need a loaded
         ' page.
-        CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("copy", False, Microsoft.VisualBasic.VariantType.Null)
+        CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("copy", False, vbNull)
     End Sub
 
     Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
-        CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("paste", False, Microsoft.VisualBasic.VariantType.Null)
+        CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("paste", False, vbNull)
     End Sub
 
     Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
-        CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("SelectAll", False, Microsoft.VisualBasic.VariantType.Null)
+        CType(Me.TabControl1.SelectedTab.Controls.Item(0), WebBrowser).Document.ExecCommand("SelectAll", False, vbNull)
     End Sub
 
     Private Sub FindTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindTextToolStripMenuItem.Click

@@ -16,12 +16,12 @@ Module Module1
 
         url2 = CType(sender, WebBrowser).Url.ToString
         ' Today has no time part, so a page gets one history entry per date.
-        dateandurl = day & ControlChars.Tab.ToString() & url2
+        dateandurl = day & ControlChars.Tab & url2
         If History.ListBox1.Items.Contains(dateandurl) Then
 
         Else
             History.ListBox1.Items.Add(dateandurl)
-            My.Settings.History.Add(dateandurl.ToString)
+            My.Settings.History.Add(dateandurl)
             My.Settings.Save()
         End If
         ''''''''''''''''''''''Parent''''''''''''''''''''''''
@@ -31,14 +31,14 @@ Module Module1
                 ' at the first match.
                 If url2.Contains(whiteitem) And Not whiteitem Is "" Then
                     CType(sender, WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
-                    MsgBox("Website Blocked!" & vbCrLf & whiteitem.ToString, MsgBoxStyle.Exclamation, "Blocked Site")
+                    MsgBox("Website Blocked!" & vbCrLf & whiteitem, MsgBoxStyle.Exclamation, "Blocked Site")
                 End If
             Next
             For Each blackitem As String In Parental_Control.ListBox1.Items
                 ' String.Contains is case-sensitive, so list words must match the address's case.
                 If url2.Contains(blackitem) And Not blackitem Is "" Then
                     CType(sender, WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
-                    MsgBox("Website Blocked!" & vbCrLf & "Reason: " & "word from blacklist = " & blackitem.ToString, MsgBoxStyle.Exclamation, "Blocked Site")
+                    MsgBox("Website Blocked!" & vbCrLf & "Reason: " & "word from blacklist = " & blackitem, MsgBoxStyle.Exclamation, "Blocked Site")
                 End If
             Next
 
