@@ -23,7 +23,7 @@ Public Class Parental_Control
 
             Dim r As DialogResult
 
-            r = MsgBox("Parental Control is Not Active" & vbCrLf & "Do you want to activate it?", 4, "Parental Control Status")
+            r = MsgBox("Parental Control is Not Active" & vbCrLf & "Do you want to activate it?", MsgBoxStyle.YesNo, "Parental Control Status")
 
             If r = DialogResult.Yes Then
 
@@ -33,7 +33,7 @@ Public Class Parental_Control
 
         Else
 
-            MsgBox("Parental Control is Active", 0 + 64, "Parental Control Status")
+            MsgBox("Parental Control is Active", MsgBoxStyle.Information, "Parental Control Status")
 
         End If
 
@@ -56,7 +56,7 @@ Public Class Parental_Control
 
         If password.Length < 5 Then
 
-            MsgBox("Password need to have at least 5 characters." & vbCrLf & vbCrLf & "Password not changed.", 48, "Authorisation")
+            MsgBox("Password need to have at least 5 characters." & vbCrLf & vbCrLf & "Password not changed.", MsgBoxStyle.Exclamation, "Authorisation")
 
         Else
 
