@@ -1,26 +1,26 @@
 Public Class Favorites
     'Variables to store currently active tab address and title
-    Dim documenttitle1 As String
-    Dim documentaddress1 As String
+    Dim documenttitle As String
+    Dim documentaddress As String
 
 
     Private Sub btnAddFavorites_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddFavorites.Click
         ' Expects the selected tab's first control to be a WebBrowser that already has a Url.
-        documenttitle1 = CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle
-        documentaddress1 = CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
+        documenttitle = CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).DocumentTitle
+        documentaddress = CType(Form1.TabControl1.SelectedTab.Controls(0), WebBrowser).Url.ToString
 
         ' The search also checks sub items and needs an exact, not prefix, match, so a URL equal
         ' to any title or saved URL counts as a duplicate.
         Dim found As ListViewItem = Nothing
         ' Mono's FindItemWithText throws on an empty list where .NET finds nothing.
-        If ListView1.Items.Count > 0 Then found = ListView1.FindItemWithText(documentaddress1, True, 0, False)
+        If ListView1.Items.Count > 0 Then found = ListView1.FindItemWithText(documentaddress, True, 0, False)
         If Not found Is Nothing Then
             MessageBox.Show("Website already saved in Favorites.", "Favorites", MessageBoxButtons.OK)
         Else
-            Dim newtab As New ListViewItem(documenttitle1)
+            Dim newItem As New ListViewItem(documenttitle)
             ' The URL must stay in sub item 1, because navigation reads SubItems(1).
-            newtab.SubItems.Add(documentaddress1)
-            ListView1.Items.Add(newtab)
+            newItem.SubItems.Add(documentaddress)
+            ListView1.Items.Add(newItem)
         End If
         
     End Sub

@@ -61,14 +61,14 @@ Partial Public Class Form1
         Else : homepage = "www.google.com"
         End If
         Dim pathString As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Net Search\database\site.txt"
-        Dim data1 As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Net Search\database\addressofsite.txt"
+        Dim addressPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Net Search\database\addressofsite.txt"
         ' Favourites load only when both files exist. If either is missing the list starts empty.
-        If System.IO.File.Exists(pathString) = True And System.IO.File.Exists(data1) = True Then
+        If System.IO.File.Exists(pathString) = True And System.IO.File.Exists(addressPath) = True Then
 
             Dim linesname() As String = System.IO.File.ReadAllLines(pathString)
-            Dim linesaddress() As String = System.IO.File.ReadAllLines(data1)
+            Dim linesaddress() As String = System.IO.File.ReadAllLines(addressPath)
             Dim favaddress As String = Nothing
-            Dim readStream1 As New StreamReader(data1)
+            Dim readStream1 As New StreamReader(addressPath)
 
             Dim favourites As New List(Of String)
 
@@ -469,7 +469,7 @@ Partial Public Class Form1
         End If
 
         If fullscreen = True And Cursor.Position.Y > 150 Then
-            fullscreen1()
+            fullscreenstart()
         End If
     End Sub
 

@@ -490,10 +490,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        fullscreen1()
+        fullscreenstart()
     End Sub
 
-    Sub fullscreen1()
+    Sub fullscreenstart()
         'Makes the controls in the form not visible.
         MenuStrip1.Visible = False
         ToolStrip1.Visible = False
@@ -526,7 +526,7 @@ Partial Public Class Form1
         TabControl1.Height = Me.Height - 10
     End Sub
     ''' <summary>
-    ''' This must show exactly the controls fullscreen1 hides, so a new toolbar control needs to be
+    ''' This must show exactly the controls fullscreenstart hides, so a new toolbar control needs to be
     ''' added to both lists.
     ''' </summary>
     Sub fullscreenend()

@@ -1,6 +1,6 @@
 Module Module1
 
-    Dim url2 As String
+    Dim url As String
     Dim dateandurl As String
     Dim day As DateTime = New DateTime()
 
@@ -14,9 +14,9 @@ Module Module1
         CType(sender, WebBrowser).ScriptErrorsSuppressed = True
         day = DateTime.Today
 
-        url2 = CType(sender, WebBrowser).Url.ToString
+        url = CType(sender, WebBrowser).Url.ToString
         ' Today has no time part, so a page gets one history entry per date.
-        dateandurl = day & ControlChars.Tab & url2
+        dateandurl = day & ControlChars.Tab & url
         If History.ListBox1.Items.Contains(dateandurl) Then
 
         Else
@@ -26,19 +26,19 @@ Module Module1
         End If
         ''''''''''''''''''''''Parent''''''''''''''''''''''''
         If Parental_Control.chkActive.Checked Then
-            For Each whiteitem As String In Parental_Control.ListBox3.Items
+            For Each siteitem As String In Parental_Control.ListBox3.Items
                 ' Each matching item redirects and shows its own message; the loop does not stop
                 ' at the first match.
-                If url2.Contains(whiteitem) And Not whiteitem Is "" Then
+                If url.Contains(siteitem) And Not siteitem Is "" Then
                     CType(sender, WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
-                    MsgBox("Website Blocked!" & vbCrLf & whiteitem, MsgBoxStyle.Exclamation, "Blocked Site")
+                    MsgBox("Website Blocked!" & vbCrLf & siteitem, MsgBoxStyle.Exclamation, "Blocked Site")
                 End If
             Next
-            For Each blackitem As String In Parental_Control.ListBox1.Items
+            For Each keyworditem As String In Parental_Control.ListBox1.Items
                 ' String.Contains is case-sensitive, so list words must match the address's case.
-                If url2.Contains(blackitem) And Not blackitem Is "" Then
+                If url.Contains(keyworditem) And Not keyworditem Is "" Then
                     CType(sender, WebBrowser).Navigate("http://www.microsoft.com/en-us/default.aspx")
-                    MsgBox("Website Blocked!" & vbCrLf & "Reason: " & "word from blacklist = " & blackitem, MsgBoxStyle.Exclamation, "Blocked Site")
+                    MsgBox("Website Blocked!" & vbCrLf & "Reason: " & "word from blacklist = " & keyworditem, MsgBoxStyle.Exclamation, "Blocked Site")
                 End If
             Next
 

@@ -40,7 +40,7 @@ Public Class Parental_Control
     End Sub
 
 
-    Private Sub Parental_Control_Load_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Parental_Control_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         lblParentalCont.Text = "Parental Control allows you as a parent to block inappropriate content for your child."
         Label3.Text = "Block specific website." & vbCrLf & "eg. http://example.com"
