@@ -70,8 +70,6 @@ Partial Public Class Form1
             Dim favaddress As String = Nothing
             Dim readStream1 As New StreamReader(addressPath)
 
-            Dim favourites As New List(Of String)
-
             ' Names and addresses pair by line: the nth line of site.txt is shown with the nth
             ' line of addressofsite.txt. The inner loop reads both streams in step and uses up
             ' every name on the first pass of the outer loop. Later passes find favname Nothing
@@ -83,7 +81,6 @@ Partial Public Class Form1
                     favaddress = line
                     While (favname IsNot Nothing)
 
-                        favourites.Add(favname)
                         Dim itm As New ListViewItem(favname)
                         itm.SubItems.Add(favaddress)
                         Favorites.ListView1.Items.Add(itm)
